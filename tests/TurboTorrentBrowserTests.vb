@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 ''' <summary>
 ''' Runs with MONO_BROWSER_ENGINE=webkit, so that the form's WebBrowser uses the stand-in engine
 ''' from stubs/, and under Xvfb. Each test takes the form as the program's Main does, from My.Forms.
