@@ -121,7 +121,7 @@ Public Class TurboTorrentBrowser
         WebBrowser1.Navigate("https://thunderbytes.net")
     End Sub
 
-    Private Sub TheTorrentBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TurboTorrentBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer also sets ScriptErrorsSuppressed to True. To let script error dialogs show
         ' again, both places must be changed, because this runs after InitializeComponent and
         ' would override the designer value.
